@@ -15,18 +15,20 @@ Public Class Main
             .Open()
         End With
 
+        ' Each screen is embedded in Panel1 as a child control. Mono refuses to add a form that has
+        ' an MDI parent to a panel, so TopLevel is cleared instead, which embeds it the same way.
         '時間數據
-        DataShow.MdiParent = Me
+        DataShow.TopLevel = False
 
         '月報表
-        MonthRecord.MdiParent = Me
+        MonthRecord.TopLevel = False
 
         '日報表
-        DayRecord.MdiParent = Me
+        DayRecord.TopLevel = False
 
         '測試電費
-        Calculation.MdiParent = Me
-        Setting.MdiParent = Me
+        Calculation.TopLevel = False
+        Setting.TopLevel = False
 
         '加入集合
         With Panel1.Controls

@@ -110,9 +110,8 @@ Partial Public Class Setting
     ''' <summary>
     ''' Dim at class level makes this Private to the form, so other code in the assembly cannot
     ''' reach it, unlike the Friend controls. It is not WithEvents, so no Handles clause can bind to
-    ''' it. It holds Nothing until it is assigned, and using any member of it before then throws a
-    ''' NullReferenceException.
+    ''' it. It is created here, so Setting_Load can add its PowerMeter and FeeSet tables.
     ''' </summary>
-    Dim db As DataSet
+    Dim db As New DataSet
 
 End Class

@@ -1,6 +1,158 @@
 Option Strict Off
 Option Explicit On
 
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("Eco5_RecordDataSet")>  _
+Partial Public Class Eco5_RecordDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Private tableReport_Month As Report_MonthDataTable
+    
+    Private tableReport_Month_Date As Report_Month_DateDataTable
+    
+    Private tableReport_Day As Report_DayDataTable
+    
+    Private tableReport_Day_Date As Report_Day_DateDataTable
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.DataSetName = "Eco5_RecordDataSet"
+        Me.tableReport_Month = New Report_MonthDataTable()
+        MyBase.Tables.Add(Me.tableReport_Month)
+        Me.tableReport_Month_Date = New Report_Month_DateDataTable()
+        MyBase.Tables.Add(Me.tableReport_Month_Date)
+        Me.tableReport_Day = New Report_DayDataTable()
+        MyBase.Tables.Add(Me.tableReport_Day)
+        Me.tableReport_Day_Date = New Report_Day_DateDataTable()
+        MyBase.Tables.Add(Me.tableReport_Day_Date)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Report_Month() As Report_MonthDataTable
+        Get
+            Return Me.tableReport_Month
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Report_Month_Date() As Report_Month_DateDataTable
+        Get
+            Return Me.tableReport_Month_Date
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Report_Day() As Report_DayDataTable
+        Get
+            Return Me.tableReport_Day
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Report_Day_Date() As Report_Day_DateDataTable
+        Get
+            Return Me.tableReport_Day_Date
+        End Get
+    End Property
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class Report_MonthDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Report_Month"
+            Me.Columns.Add(New Global.System.Data.DataColumn("尖峰", GetType(Global.System.Decimal), Nothing, Global.System.Data.MappingType.Element))
+            Me.Columns.Add(New Global.System.Data.DataColumn("半尖峰", GetType(Global.System.Decimal), Nothing, Global.System.Data.MappingType.Element))
+            Me.Columns.Add(New Global.System.Data.DataColumn("週六半尖峰", GetType(Global.System.Decimal), Nothing, Global.System.Data.MappingType.Element))
+            Me.Columns.Add(New Global.System.Data.DataColumn("離峰", GetType(Global.System.Decimal), Nothing, Global.System.Data.MappingType.Element))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class Report_Month_DateDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Report_Month_Date"
+            Me.Columns.Add(New Global.System.Data.DataColumn("日期", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element))
+            Me.Columns.Add(New Global.System.Data.DataColumn("平均值", GetType(Global.System.Decimal), Nothing, Global.System.Data.MappingType.Element))
+            Me.Columns.Add(New Global.System.Data.DataColumn("最大值", GetType(Global.System.Decimal), Nothing, Global.System.Data.MappingType.Element))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class Report_DayDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Report_Day"
+            Me.Columns.Add(New Global.System.Data.DataColumn("時間", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element))
+            Me.Columns.Add(New Global.System.Data.DataColumn("平均電流", GetType(Global.System.Decimal), Nothing, Global.System.Data.MappingType.Element))
+            Me.Columns.Add(New Global.System.Data.DataColumn("平均電壓", GetType(Global.System.Decimal), Nothing, Global.System.Data.MappingType.Element))
+            Me.Columns.Add(New Global.System.Data.DataColumn("實功", GetType(Global.System.Decimal), Nothing, Global.System.Data.MappingType.Element))
+            Me.Columns.Add(New Global.System.Data.DataColumn("虛功", GetType(Global.System.Decimal), Nothing, Global.System.Data.MappingType.Element))
+            Me.Columns.Add(New Global.System.Data.DataColumn("視在", GetType(Global.System.Decimal), Nothing, Global.System.Data.MappingType.Element))
+            Me.Columns.Add(New Global.System.Data.DataColumn("功因", GetType(Global.System.Decimal), Nothing, Global.System.Data.MappingType.Element))
+            Me.Columns.Add(New Global.System.Data.DataColumn("用電度數", GetType(Global.System.Decimal), Nothing, Global.System.Data.MappingType.Element))
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class Report_Day_DateDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Report_Day_Date"
+            Me.Columns.Add(New Global.System.Data.DataColumn("日期", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element))
+            Me.Columns.Add(New Global.System.Data.DataColumn("平均值", GetType(Global.System.Decimal), Nothing, Global.System.Data.MappingType.Element))
+            Me.Columns.Add(New Global.System.Data.DataColumn("最大值", GetType(Global.System.Decimal), Nothing, Global.System.Data.MappingType.Element))
+        End Sub
+    End Class
+End Class
+
 Namespace Eco5_RecordDataSetTableAdapters
     
     '''<summary>
