@@ -284,6 +284,14 @@ Partial Public Class Setting
     Private Sub TextBox_LostFocus(sender As Object, e As EventArgs)
         ' An emptied box becomes 0 so that saving does not fail on blank text.
         If sender.text = "" Then sender.text = 0
+        ' The three off-hour boxes of a row (names ending 1, 2, 3) show one value, the 0 included;
+        ' the save reads only the first.
+        Dim Name As String = sender.name
+        If Name Like "*OffHour#" Or Name Like "*S8_#" Then
+            For i = 1 To 3
+                Controls.Find(Name.Remove(Name.Length - 1) & i, True)(0).Text = sender.text
+            Next
+        End If
     End Sub
     Public Sub DataBind()
         '裝機容量
