@@ -6,6 +6,41 @@ Imports System.Reflection
 Public Module Ui
     Public Const InstallFolder As String = "示範公司\用電分析小幫手"
 
+    ''' <summary>One thread with a message loop runs every test's windows, as the program's one UI thread does.</summary>
+    Private ReadOnly UiThread As Control = StartUiThread()
+
+    Private Function StartUiThread() As Control
+        Dim Ready As New Threading.ManualResetEvent(False)
+        Dim Host As Control = Nothing
+        Dim Loop_ As New Threading.Thread(Sub()
+                                               Host = New Control
+                                               Host.CreateControl()
+                                               Ready.Set()
+                                               ' Application.Exit, as the install-folder check calls, ends a loop: start the next.
+                                               Do
+                                                   Application.Run()
+                                               Loop
+                                           End Sub)
+        Loop_.IsBackground = True
+        Loop_.SetApartmentState(Threading.ApartmentState.STA)
+        Loop_.Start()
+        Ready.WaitOne()
+        Return Host
+    End Function
+
+    ''' <summary>Runs Action on the UI thread and hands back what it throws.</summary>
+    Public Sub OnUi(ByVal Action As Action)
+        Dim Failure As Exception = Nothing
+        UiThread.Invoke(New MethodInvoker(Sub()
+                                              Try
+                                                  Action()
+                                              Catch ex As Exception
+                                                  Failure = ex
+                                              End Try
+                                          End Sub))
+        If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
+    End Sub
+
     ''' <summary>Starts Main from a working folder that holds the install folder.</summary>
     Public Function StartMain() As RecordImport.Main
         Dim Work = IO.Path.Combine(IO.Path.GetTempPath(), "RecordImport.Tests")
