@@ -216,7 +216,7 @@ Public Class Session
     Private Shared Function ReadValue(r As BinaryReader) As Object
         Dim type = r.ReadByte()
         Select Case type
-            Case &HE7, &HA7, &HEF, &HAF
+            Case &HE7
                 Dim maxLength = r.ReadUInt16()
                 r.ReadBytes(5)
                 Dim bytes As Byte()
@@ -234,29 +234,14 @@ Public Class Session
                     If length = &HFFFF Then Return DBNull.Value
                     bytes = r.ReadBytes(length)
                 End If
-                Return If(type = &HE7 OrElse type = &HEF, Encoding.Unicode.GetString(bytes), Encoding.Latin1.GetString(bytes))
-            Case &H26, &H6D, &H68
+                Return Encoding.Unicode.GetString(bytes)
+            Case &H26, &H6D
                 r.ReadByte()
-                Dim length = r.ReadByte()
-                Select Case If(type = &H6D, -CInt(length), CInt(length))
+                Select Case r.ReadByte()
                     Case 0 : Return DBNull.Value
-                    Case 1 : Return r.ReadByte()
-                    Case 2 : Return r.ReadInt16()
                     Case 4 : Return r.ReadInt32()
-                    Case 8 : Return r.ReadInt64()
-                    Case -4 : Return r.ReadSingle()
-                    Case Else : Return r.ReadDouble()
+                    Case Else : Return If(type = &H26, CObj(r.ReadInt64()), r.ReadDouble())
                 End Select
-            Case &H6C, &H6A
-                r.ReadByte()
-                r.ReadByte()
-                Dim scale = r.ReadByte()
-                Dim length = r.ReadByte()
-                If length = 0 Then Return DBNull.Value
-                Dim positive = r.ReadByte() = 1
-                Dim magnitude As New BigInteger(r.ReadBytes(length - 1), isUnsigned:=True)
-                Dim value = CDec(magnitude) / CDec(BigInteger.Pow(10, scale))
-                Return If(positive, value, -value)
             Case Else
                 Throw New NotSupportedException("TDS parameter type 0x" & type.ToString("X2"))
         End Select
