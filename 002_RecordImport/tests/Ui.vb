@@ -97,7 +97,10 @@ End Module
 ''' <summary>The test's own statements against the database, through the SQL Server stand-in.</summary>
 Public Module Db
     Public Function Connection() As SqlClient.SqlConnection
-        Dim cn As New SqlClient.SqlConnection(Configuration.ConfigurationManager.ConnectionStrings("RecordImport.My.MySettings.Eco5_RecordConnectionString").ConnectionString)
+        Dim ConnectionString = Configuration.ConfigurationManager.ConnectionStrings("RecordImport.My.MySettings.Eco5_RecordConnectionString").ConnectionString
+        ' Mono's My.Settings read the runner's exe config, not App.config: the typed DataSet's adapters are pointed at it here.
+        RecordImport.My.MySettings.Default("Eco5_RecordConnectionString") = ConnectionString
+        Dim cn As New SqlClient.SqlConnection(ConnectionString)
         cn.Open()
         Return cn
     End Function
@@ -121,7 +124,7 @@ Public Module Db
              MeterID, RecDate, Top, Half, SatHalf, Off, Demand, DemandHalf, DemandSatHalf, DemandOff, W)
     End Sub
 
-    ''' <summary>Puts the readings, meters and rates back as Eco5_Record.sql ships them.</summary>
+    ''' <summary>Empties MeterRecord and puts the ten meters back as Eco5_Record.sql ships them, in the tests' own database Eco5_Record_Test (App.config).</summary>
     Public Sub Restore()
         Exec("delete from MeterRecord")
         For i = 1 To 10

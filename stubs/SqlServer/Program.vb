@@ -139,7 +139,8 @@ Public Class Session
         Dim dbOffset = BitConverter.ToUInt16(payload, 68)
         Dim dbLength = BitConverter.ToUInt16(payload, 70)
         Dim database = Encoding.Unicode.GetString(payload, dbOffset, dbLength * 2)
-        Pg = New NpgsqlConnection(PgConnection & ";Database=" & database)
+        ' No pool: a client connection's PostgreSQL connection ends with it, so .ci/test can drop a database.
+        Pg = New NpgsqlConnection(PgConnection & ";Pooling=false;Database=" & database)
         Pg.Open()
         Dim w As New BinaryWriter(New MemoryStream, Encoding.Unicode)
         Dim name = "Microsoft SQL Server"
