@@ -46,6 +46,8 @@ Public Module Ui
         Dim Work = IO.Path.Combine(IO.Path.GetTempPath(), "RecordImport.Tests")
         IO.Directory.CreateDirectory(IO.Path.Combine(Work, InstallFolder))
         Environment.CurrentDirectory = Work
+        ' Mono's My.Settings read the runner's exe config, not App.config: the typed DataSet's adapters are pointed at it here.
+        RecordImport.My.MySettings.Default("Eco5_RecordConnectionString") = Db.ConnectionString()
         Dim Main As New RecordImport.Main
         Main.Show()
         Return Main
@@ -96,10 +98,11 @@ End Module
 
 ''' <summary>The test's own statements against the database, through the SQL Server stand-in.</summary>
 Public Module Db
+    Public Function ConnectionString() As String
+        Return Configuration.ConfigurationManager.ConnectionStrings("RecordImport.My.MySettings.Eco5_RecordConnectionString").ConnectionString
+    End Function
+
     Public Function Connection() As SqlClient.SqlConnection
-        Dim ConnectionString = Configuration.ConfigurationManager.ConnectionStrings("RecordImport.My.MySettings.Eco5_RecordConnectionString").ConnectionString
-        ' Mono's My.Settings read the runner's exe config, not App.config: the typed DataSet's adapters are pointed at it here.
-        RecordImport.My.MySettings.Default("Eco5_RecordConnectionString") = ConnectionString
         Dim cn As New SqlClient.SqlConnection(ConnectionString)
         cn.Open()
         Return cn
