@@ -6,7 +6,7 @@ Public Class Main
     Private startx, starty As Single
 
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Call UpdateACL()
+        If Not UpdateACL() Then Return
 
         With cn
             ' If this name is missing from the config file, the lookup returns Nothing and this

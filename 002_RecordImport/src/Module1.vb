@@ -7,7 +7,7 @@ Module Module1
     Public SearchSQL As String = ""
     Public MeterSelectStr As String = ""
 
-    Sub UpdateACL()
+    Function UpdateACL() As Boolean
         Dim path As String = ""
         If Not Environment.GetEnvironmentVariable("ProgramFiles(x86)") = "" Then
             path = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFilesX86), "示範公司\用電分析小幫手")
@@ -18,14 +18,16 @@ Module Module1
             Try
                 Dim dInfo As New IO.DirectoryInfo(path)
                 Dim dSecurity As DirectorySecurity = IO.Directory.GetAccessControl(path, AccessControlSections.All)
-                dSecurity.AddAccessRule(New FileSystemAccessRule("Users", FileSystemRights.Write, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, AccessControlType.Allow))
+                dSecurity.AddAccessRule(New FileSystemAccessRule(Security.Principal.WindowsIdentity.GetCurrent().Name, FileSystemRights.Write, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, AccessControlType.Allow))
                 IO.Directory.SetAccessControl(path, dSecurity)
             Catch ex As Exception
 
             End Try
+            Return True
         Else
             MessageBox.Show("資料夾不存在", "用電分析小幫手", MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Application.Exit()
+            Return False
         End If
-    End Sub
+    End Function
 End Module

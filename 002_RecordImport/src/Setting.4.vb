@@ -24,9 +24,9 @@ Partial Public Class Setting
             Try
                 FeeSet.Fill(db, "FeeSet")
             Catch ex As Exception
-                ' Execution continues after the message. The table was cleared above, so the reads
-                ' below see only what the failed fill left in it.
+                ' The table was cleared above and holds nothing to read, so the boxes are left as they are.
                 MsgBox(ex.ToString)
+                Exit Sub
             End Try
         End Using
         ' Every read from here on needs at least six rows, because Rows(n) throws when n is past

@@ -104,9 +104,12 @@ Public Class MainTests
             Environment.CurrentDirectory = Work
             Dim Open As New Form
             Open.Show()
-            Assert.Equal({"資料夾不存在"}, Messages(Sub() RecordImport.Module1.UpdateACL()))
-            ' The program ends: its windows close.
+            RecordImport.Module1.cn.ConnectionString = ""
+            Main = New RecordImport.Main
+            Assert.Equal({"資料夾不存在"}, Messages(Sub() Main.Show()))
+            ' The program ends: its windows close, and Main's load goes no further, to the database.
             Assert.False(Open.Visible)
+            Assert.Equal("", RecordImport.Module1.cn.ConnectionString)
             IO.Directory.CreateDirectory(IO.Path.Combine(Work, InstallFolder))
             Assert.Empty(Messages(Sub() RecordImport.Module1.UpdateACL()))
              End Sub)
