@@ -1081,9 +1081,9 @@ Partial Class Setting
         Me.Normal1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.Normal1.Font = New System.Drawing.Font("微軟正黑體", 15.75!)
         Me.Normal1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64,Byte),Integer), CType(CType(64,Byte),Integer), CType(CType(64,Byte),Integer))
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
+        Me.InitializeFixedPeakTable()
+        Me.InitializeThreePeriodTables()
+        Me.InitializeVariablePeakTable()
+        Me.InitializeTwoPeriodTable()
     End Sub
 End Class

@@ -2,7 +2,7 @@ Partial Class Setting
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeVariablePeakTable()
         '
         'Label192
         '

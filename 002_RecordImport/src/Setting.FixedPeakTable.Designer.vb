@@ -5,7 +5,7 @@ Partial Class Setting
     '可以使用 Windows Form 設計工具進行修改。
     '請不要使用程式碼編輯器進行修改。
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeFixedPeakTable()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Setting))
         Me.Normal1.Location = New System.Drawing.Point(400, 136)
         Me.Normal1.Name = "Normal1"
