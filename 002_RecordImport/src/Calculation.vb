@@ -29,10 +29,10 @@ Public Class Calculation
         Dim BasicFeeD As Double
         Dim FlowFeeD As Double
         Dim OverFeeD As Double
-        Dim sTopDemand(1) As Integer
-        Dim sHalfDemand(1) As Integer
-        Dim sSatHalfDemand(1) As Integer
-        Dim sOffDemand(1) As Integer
+        Dim sTopUse(1) As Integer
+        Dim sHalfUse(1) As Integer
+        Dim sSatHalfUse(1) As Integer
+        Dim sOffUse(1) As Integer
         Dim Demand(1) As Integer
         Dim DemandHalf(1) As Integer
         Dim DemandSatHalf(1) As Integer
@@ -68,7 +68,7 @@ Public Class Calculation
         GetMeterData(MeterID)
         Condition = " @StartDate and @EndDate"
 
-        Dim sqlF1 As String = ""
+        Dim Sqlf1 As String = ""
         ' Usage per period is the counter at the month's last reading minus the counter at its
         ' first. For example, a top counter of 1200 at the first reading and 1500 at the last
         ' gives 300. Demand columns are the month's maxima.
@@ -99,10 +99,10 @@ Public Class Calculation
                         aDate(i) = Convert.ToDateTime(dr("日期") & "/01").Month
                         ' Each column is converted to Integer on assignment, so a NULL aggregate
                         ' makes this throw.
-                        sTopDemand(i) = dr("尖峰用電")
-                        sHalfDemand(i) = dr("半尖峰用電")
-                        sSatHalfDemand(i) = dr("週六半尖峰用電")
-                        sOffDemand(i) = dr("離峰用電")
+                        sTopUse(i) = dr("尖峰用電")
+                        sHalfUse(i) = dr("半尖峰用電")
+                        sSatHalfUse(i) = dr("週六半尖峰用電")
+                        sOffUse(i) = dr("離峰用電")
                         Demand(i) = dr("Demand")
                         DemandHalf(i) = dr("DemandHalf")
                         DemandSatHalf(i) = dr("DemandSatHalf")
@@ -178,22 +178,22 @@ Public Class Calculation
 
         Select Case FeeTypeIndex
             Case 1, 2
-                Dim ReachDayOfCheckFee As Boolean = False
+                Dim Summer As Boolean = False
                 ' Only months 6 through 9 use the Sum_ rates. A month of 0 from an empty query
                 ' falls back to NoSum_.
                 If aDate(0) >= 6 And aDate(0) <= 9 Then
-                    ReachDayOfCheckFee = True
+                    Summer = True
                 End If
                 ' This returns the total and fills BasicFeeD, FlowFeeD and OverFeeD, which are
                 ' read back right after.
-                TotalFee += Two.Caculate(SupplyT, ReachDayOfCheckFee, sTopDemand(0), sSatHalfDemand(0), sOffDemand(0),
+                TotalFee += Two.Caculate(SupplyT, Summer, sTopUse(0), sSatHalfUse(0), sOffUse(0),
                                      Demand(0), DemandSatHalf(0), DemandOff(0), ocap, halfcap, sathalfcap, offcap, BasicFeeD,
                                      FlowFeeD, OverFeeD)
                 BasicFee += BasicFeeD
                 FlowFee += FlowFeeD
                 OverFee += OverFeeD
                 ' These rates are only shown in the report; the fees were already computed above.
-                If ReachDayOfCheckFee Then
+                If Summer Then
                     FlowTop = Two.Sum_Flow_Top(SupplyT)
                     FlowHalf = 0
                     FlowSatHalf = Two.Sum_Flow_SatHalf(SupplyT)
@@ -206,24 +206,24 @@ Public Class Calculation
                 End If
 
             Case 3, 4, 5, 6
-                Dim AddSatHalfTime As Boolean = True
+                Dim IfFix As Boolean = True
                 ' Variable-peak plans (5, 6) pass False, and their top price comes from
                 ' Sum_Flow_Top_IfNoFix.
                 If FeeTypeIndex = 5 Or FeeTypeIndex = 6 Then
-                    AddSatHalfTime = False
+                    IfFix = False
                 End If
-                Dim ReachDayOfCheckFee As Boolean = False
+                Dim Summer As Boolean = False
                 If aDate(0) >= 6 And aDate(0) <= 9 Then
-                    ReachDayOfCheckFee = True
+                    Summer = True
                 End If
-                TotalFee += Three.Caculate(SupplyT, ReachDayOfCheckFee, AddSatHalfTime, sTopDemand(0), sHalfDemand(0), sSatHalfDemand(0), sOffDemand(0),
+                TotalFee += Three.Caculate(SupplyT, Summer, IfFix, sTopUse(0), sHalfUse(0), sSatHalfUse(0), sOffUse(0),
                                      Demand(0), DemandHalf(0), DemandSatHalf(0), DemandOff(0), ocap, halfcap, sathalfcap, offcap, BasicFeeD,
                                      FlowFeeD, OverFeeD)
                 BasicFee += BasicFeeD
                 FlowFee += FlowFeeD
                 OverFee += OverFeeD
-                If ReachDayOfCheckFee Then
-                    If AddSatHalfTime Then
+                If Summer Then
+                    If IfFix Then
                         FlowTop = Three.Sum_Flow_Top(SupplyT)
                     Else
                         FlowTop = Three.Sum_Flow_Top_IfNoFix(SupplyT)
@@ -267,10 +267,10 @@ Public Class Calculation
         rp(11) = New ReportParameter("OffCap", CStr(offcap))
 
         ' Index 1 is always 0 here, so each total equals the chosen month's usage.
-        rp(12) = New ReportParameter("TopHour", CStr(sTopDemand(0) + sTopDemand(1)))
-        rp(13) = New ReportParameter("HalfHour", CStr(sHalfDemand(0) + sHalfDemand(1)))
-        rp(14) = New ReportParameter("SatHalfHour", CStr(sSatHalfDemand(0) + sSatHalfDemand(1)))
-        rp(15) = New ReportParameter("OffHour", CStr(sOffDemand(0) + sOffDemand(1)))
+        rp(12) = New ReportParameter("TopHour", CStr(sTopUse(0) + sTopUse(1)))
+        rp(13) = New ReportParameter("HalfHour", CStr(sHalfUse(0) + sHalfUse(1)))
+        rp(14) = New ReportParameter("SatHalfHour", CStr(sSatHalfUse(0) + sSatHalfUse(1)))
+        rp(15) = New ReportParameter("OffHour", CStr(sOffUse(0) + sOffUse(1)))
 
         rp(16) = New ReportParameter("TopPrice", CStr(FlowTop))
         rp(17) = New ReportParameter("HalfPrice", CStr(FlowHalf))
