@@ -76,10 +76,9 @@ Public Class Form1
 
         '選擇供電方式
         If SupplyType.Checked = True Then
-            ' 1 means extra-high-voltage supply (button checked) and 0 means high-voltage supply.
-            intSupplyType = 1
+            intSupplyType = FeeCalculate.SupplyType.HyperPress
         Else
-            intSupplyType = 0
+            intSupplyType = FeeCalculate.SupplyType.HighPress
         End If
 
         '選擇夏月或非夏月

@@ -55,13 +55,12 @@ Public Class Calculation
         ' two-period, 3–4 three-period with a fixed peak, and 5–6 three-period with a variable
         ' peak.
         FeeTypeIndex = Fee_Type.SelectedIndex + 1
-        ' Odd codes are high voltage and take rate slot 0; even codes are extra-high voltage and
-        ' take slot 1.
+        ' Odd codes are high voltage; even codes are extra-high voltage.
         Select Case FeeTypeIndex
             Case 1, 3, 5       '二段式高壓, 三段式(尖峰時間固定)高壓, 三段式(尖峰時間可變動)高壓
-                SupplyT = 0
+                SupplyT = SupplyType.HighPress
             Case Else
-                SupplyT = 1
+                SupplyT = SupplyType.HyperPress
         End Select
         ' This fills the capacity fields. If the meter has no row, they keep the values from the
         ' previous query.
