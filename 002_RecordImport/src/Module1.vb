@@ -16,7 +16,6 @@ Module Module1
         End If
         If IO.Directory.Exists(path) Then
             Try
-                Dim dInfo As New IO.DirectoryInfo(path)
                 Dim dSecurity As DirectorySecurity = IO.Directory.GetAccessControl(path, AccessControlSections.All)
                 dSecurity.AddAccessRule(New FileSystemAccessRule(Security.Principal.WindowsIdentity.GetCurrent().Name, FileSystemRights.Write, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, AccessControlType.Allow))
                 IO.Directory.SetAccessControl(path, dSecurity)

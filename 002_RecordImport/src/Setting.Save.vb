@@ -13,9 +13,9 @@ Partial Public Class Setting
                 ' The connection is opened only when it is closed, so one left open by an earlier
                 ' call is reused.
                 If cn.State = ConnectionState.Closed Then cn.Open()
-                ' Each FeeSet row is fixed by ID. 1 and 2 are the combined rates, 3 and 4 the
-                ' three-period rates, 5 and 6 the lighting rates. An update whose ID row is absent
-                ' changes nothing and raises no error.
+                ' Each FeeSet row is fixed by ID. 1 and 2 are the two-period rates, 3 and 4 the
+                ' three-period rates with a fixed peak, 5 and 6 those with a variable peak. An
+                ' update whose ID row is absent changes nothing and raises no error.
                 Cmd.CommandText = "update FeeSet set S1=" & SqlNumber(Two_High_Sum_Demand.Text) & _
                     ",S3=" & SqlNumber(Two_High_Sum_SatHalfDemand.Text) & _
                     ",S4=" & SqlNumber(Two_High_Sum_OffDemand.Text) & _
